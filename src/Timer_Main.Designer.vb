@@ -29,8 +29,8 @@ Partial Class Timer_Main
         Me.btnStop = New System.Windows.Forms.Button()
         Me.numMin = New System.Windows.Forms.NumericUpDown()
         Me.numSec = New System.Windows.Forms.NumericUpDown()
-        Me.lblHrs = New System.Windows.Forms.Label()
         Me.lblMin = New System.Windows.Forms.Label()
+        Me.lblSec = New System.Windows.Forms.Label()
         Me.lblTime = New System.Windows.Forms.Label()
         Me.timerTips = New System.Windows.Forms.ToolTip(Me.components)
         CType(Me.numMin, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -78,23 +78,23 @@ Partial Class Timer_Main
         Me.numSec.TabIndex = 3
         Me.timerTips.SetToolTip(Me.numSec, "Input amount of seconds to count down. Upper limit is 59.")
         '
-        'lblHrs
-        '
-        Me.lblHrs.AutoSize = True
-        Me.lblHrs.Location = New System.Drawing.Point(62, 14)
-        Me.lblHrs.Name = "lblHrs"
-        Me.lblHrs.Size = New System.Drawing.Size(23, 13)
-        Me.lblHrs.TabIndex = 4
-        Me.lblHrs.Text = "min"
-        '
         'lblMin
         '
         Me.lblMin.AutoSize = True
-        Me.lblMin.Location = New System.Drawing.Point(160, 14)
+        Me.lblMin.Location = New System.Drawing.Point(62, 14)
         Me.lblMin.Name = "lblMin"
-        Me.lblMin.Size = New System.Drawing.Size(24, 13)
+        Me.lblMin.Size = New System.Drawing.Size(23, 13)
         Me.lblMin.TabIndex = 4
-        Me.lblMin.Text = "sec"
+        Me.lblMin.Text = "min"
+        '
+        'lblSec
+        '
+        Me.lblSec.AutoSize = True
+        Me.lblSec.Location = New System.Drawing.Point(160, 14)
+        Me.lblSec.Name = "lblSec"
+        Me.lblSec.Size = New System.Drawing.Size(24, 13)
+        Me.lblSec.TabIndex = 4
+        Me.lblSec.Text = "sec"
         '
         'lblTime
         '
@@ -119,8 +119,8 @@ Partial Class Timer_Main
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(284, 92)
         Me.Controls.Add(Me.lblTime)
+        Me.Controls.Add(Me.lblSec)
         Me.Controls.Add(Me.lblMin)
-        Me.Controls.Add(Me.lblHrs)
         Me.Controls.Add(Me.numSec)
         Me.Controls.Add(Me.numMin)
         Me.Controls.Add(Me.btnStop)
@@ -145,8 +145,8 @@ Partial Class Timer_Main
     Friend WithEvents btnStop As System.Windows.Forms.Button
     Friend WithEvents numMin As System.Windows.Forms.NumericUpDown
     Friend WithEvents numSec As System.Windows.Forms.NumericUpDown
-    Friend WithEvents lblHrs As System.Windows.Forms.Label
     Friend WithEvents lblMin As System.Windows.Forms.Label
+    Friend WithEvents lblSec As System.Windows.Forms.Label
     Friend WithEvents lblTime As System.Windows.Forms.Label
     Friend WithEvents timerTips As System.Windows.Forms.ToolTip
 End Class
