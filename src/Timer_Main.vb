@@ -1,11 +1,11 @@
 Public Class Timer_Main
 
     'Declaration of variables
-    Dim tehTime As Integer
+    Dim timeLeft As Integer
 
     Private Sub btnStart_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnStart.Click
         ' Total seconds, e.g. 2 min 5 sec gives 125.
-        tehTime = numMin.Value * 60 + numSec.Value
+        timeLeft = numMin.Value * 60 + numSec.Value
         Timer1.Interval = 1000
         Timer1.Enabled = True
     End Sub
@@ -26,14 +26,14 @@ Public Class Timer_Main
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
         setText()
-        If tehTime = 0 Then
+        If timeLeft = 0 Then
             Timer1.Enabled = False
             Me.TopMost = True
             Me.Enabled = True
             MsgBox("Countdown finished!", , "Status")
             Me.TopMost = False
         Else
-            tehTime -= 1
+            timeLeft -= 1
         End If
     End Sub
 
@@ -41,8 +41,8 @@ Public Class Timer_Main
         Dim min As Integer
         Dim sec As Integer
 
-        min = tehTime \ 60
-        sec = tehTime Mod 60
+        min = timeLeft \ 60
+        sec = timeLeft Mod 60
 
         ' Pads each part to two digits. 100 minutes prints as three.
         If (min < 10) Then
